@@ -6,7 +6,7 @@ Module Lang_Support
         Dim _lang As String
         Dim _selectedLang As String
         L_Box.Items.Clear()
-        _selectedLang = CommonFunctions.Lang
+        _selectedLang = My.Settings.Lang
         L_Box.Items.Add(_selectedLang)
         ' LangArray must be assigned first, since looping over Nothing throws.
         For Each _lang In _LangArray

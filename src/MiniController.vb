@@ -51,7 +51,7 @@ Public Class MiniController
         Try
             ' A missing or unreadable Bakgrund.jpg in the working directory is ignored, and the
             ' image set in the designer stays.
-            Bakgrund.Image = Image.FromFile(Environment.CurrentDirectory & "\Bakgrund.jpg")
+            Bakgrund.Image = Image.FromFile(IO.Path.Combine(Environment.CurrentDirectory, "Bakgrund.jpg"))
         Catch ex As Exception
         End Try
 
