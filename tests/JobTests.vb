@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
@@ -11,13 +9,15 @@ Public Class JobTests
 
     Private Const DefaultBus As String = "15/7/10=0C33|15/7/4=00|15/7/5=01|15/7/6=00"
     Private form As Global.MiniController.MiniController
+    Private folder As String
 
     Private Function Start(Optional ByVal bus As String = DefaultBus, Optional ByVal lang As String = "eng", Optional ByVal prepare As Action = Nothing) As Global.MiniController.MiniController
-        Dim dir As String = Path.Combine(Path.GetTempPath(), "mc-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(dir)
-        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Lang_" & lang & ".tbx"), Path.Combine(dir, "Lang_" & lang & ".tbx"))
-        If bus IsNot Nothing Then File.WriteAllLines(Path.Combine(dir, "KNX_bus.txt"), bus.Split("|"c))
-        Environment.CurrentDirectory = dir
+        Dispose()
+        folder = Path.Combine(Path.GetTempPath(), "mc-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Environment.CurrentDirectory = folder
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Lang_" & lang & ".tbx"), "Lang_" & lang & ".tbx")
+        If bus IsNot Nothing Then File.WriteAllLines("KNX_bus.txt", bus.Split("|"c))
         If prepare IsNot Nothing Then prepare()
         Settings.Lang = lang
         form = New Global.MiniController.MiniController
@@ -25,12 +25,21 @@ Public Class JobTests
         Return form
     End Function
 
+    ''' <summary>Mono keeps user.config under XDG_DATA_HOME: the tests save theirs apart.</summary>
+    Private Shared ReadOnly SettingsFolder As String = Path.Combine(Path.GetTempPath(), "mc-settings-" & Guid.NewGuid().ToString("N"))
+
+    Shared Sub New()
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", SettingsFolder)
+    End Sub
+
     Public Sub New()
         Settings.Reload()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If form IsNot Nothing AndAlso Not form.IsDisposed Then Raise(form.B_close, "OnClick")
+        If folder IsNot Nothing Then Directory.Delete(folder, True)
+        folder = Nothing
     End Sub
 
     Private Shared ReadOnly Property Settings As Global.MiniController.My.MySettings
@@ -87,7 +96,6 @@ Public Class JobTests
         Dim f = Start("15/7/10=0C33|15/7/5=01|15/7/6=00")
         Assert.False(f.T_temp.Visible)
         Assert.Contains("X: Error, no answer (B_4-15/7/4)!", Log())
-        Raise(f.B_close, "OnClick")
 
         f = Start(Nothing)
         Assert.Equal("X: Error, no KNX gateway!", f.T_status.Text)
@@ -218,6 +226,19 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub SavedSettingsKeepTheValuesLeftAtTheirDefaults()
+        Settings.Titel = "Hall"
+        Settings.Save()
+        Settings.Reload()
+        Try
+            Assert.Equal("Hall", Settings.Titel)
+            Assert.Equal("swe;eng", Settings.LangSupport)
+        Finally
+            Directory.Delete(SettingsFolder, True)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub LearnSceneWritesValuePlus127()
         Dim f = Start()
         Raise(f.B_setting, "OnClick")
@@ -251,11 +272,10 @@ Public Class JobTests
     Public Sub BackgroundPictureFromTheWorkingFolderOrNone()
         Dim f = Start()
         Assert.Null(f.Bakgrund.Image)
-        Raise(f.B_close, "OnClick")
 
         f = Start(prepare:=Sub()
                                Using picture As New Bitmap(64, 48)
-                                   picture.Save(Path.Combine(Environment.CurrentDirectory, "Bakgrund.jpg"), Imaging.ImageFormat.Jpeg)
+                                   picture.Save(Path.Combine(folder, "Bakgrund.jpg"), Imaging.ImageFormat.Jpeg)
                                End Using
                            End Sub)
         Assert.Equal(New Size(64, 48), f.Bakgrund.Image.Size)
