@@ -36,9 +36,7 @@ Namespace KNX_gateway
 
         Public Sub write(ByVal adress As String, ByVal value As Object, ByVal flag As Boolean)
             SyncLock Me
-                If bus Is Nothing Then
-                    Throw New InvalidOperationException("The connection is not open")
-                End If
+                If bus Is Nothing Then Return
                 bus(adress) = CByte(value).ToString("X2")
                 File.WriteAllLines(busFile, bus.Select(Function(kv) kv.Key & "=" & kv.Value))
                 telegram(adress)

@@ -99,7 +99,9 @@ Public Class JobTests
 
         f = Start(Nothing)
         Assert.Equal("X: Error, no KNX gateway!", f.T_status.Text)
+        Raise(f.B_4, "OnClick")
         Assert.True(f.Visible)
+        Assert.False(File.Exists("KNX_bus.txt"))
     End Sub
 
     <Fact>
