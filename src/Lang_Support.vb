@@ -14,9 +14,7 @@ Module Lang_Support
                 L_Box.Items.Add(_lang)
             End If
         Next
-        ' Throws if the current language has under three characters; selection only takes effect
-        ' when an item equals those three.
-        L_Box.SelectedItem = _selectedLang.Substring(0, 3)
+        L_Box.SelectedItem = _selectedLang
     End Sub
     Public Property LangArray() As String()
         Get

@@ -86,7 +86,6 @@ Public Class MiniController
 
     Private Sub eventHandler(ByVal adress As String, ByVal data As Object) Handles knx.KNX_event
         If adress = bAdress(0) Then
-            MsgBox("adress")
             setTempStatus(T_temp, data)
         ElseIf adress = bAdress(4) Then
             setKnappStatus(B_4, data)
@@ -111,9 +110,9 @@ Public Class MiniController
                 'Temperaturavläsning. Konvertera rådata och korta ned till 1 decimal.
                 Dim value As String = conv.fromDPT("9.001", data, False)
                 ' The value is cut at the first comma, not rounded. For example "21,456" gives pos
-                ' 2, and 6 - 2 >= 3, so the result is "21,4".
+                ' 2, and 6 - 2 >= 3, so the result is "21,4". A value without a comma stays whole.
                 Dim pos As Integer = value.IndexOf(",")
-                If value.Length - pos >= 3 Then
+                If pos >= 0 AndAlso value.Length - pos >= 3 Then
                     value = value.Substring(0, pos + 2)
                 End If
                 obj.Text = value & " " & Chr(176) & "C"
@@ -182,8 +181,9 @@ Public Class MiniController
     ''' exception here shows the message and closes the form.
     ''' </summary>
     Private Sub getLangSettings()
+        Dim sr As System.IO.StreamReader = Nothing
         Try
-            Dim sr As New System.IO.StreamReader("Lang_" & My.Settings.Lang & ".tbx")
+            sr = New System.IO.StreamReader("Lang_" & My.Settings.Lang & ".tbx")
 
             Dim line As String = ""
             Dim temp() As String
@@ -211,6 +211,7 @@ Public Class MiniController
 
             sr.Close()
         Catch ex As Exception
+            If Not sr Is Nothing Then sr.Close()
             MsgBox("FileNotFound: " & "Lang_" & My.Settings.Lang & ".tbx!" & vbCrLf & "Program will close!")
             Me.Close()
         End Try
@@ -328,16 +329,19 @@ Public Class MiniController
     Private Sub saveScene(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
         Dim btn As Label = CType(eventSender, Label)
 
-        Select Case btn.Name
-            Case "B_sparaS1"
-                ' V_1 must hold an integer. 127 is added before the write, so 1 goes out as 128
-                ' and 5 as 132.
-                knx.write(mcS.A_1.Text, CInt(mcS.V_1.Text) + 127, False)
-            Case "B_sparaS2"
-                knx.write(mcS.A_2.Text, CInt(mcS.V_2.Text) + 127, False)
-            Case "B_sparaS3"
-                knx.write(mcS.A_3.Text, CInt(mcS.V_3.Text) + 127, False)
-        End Select
+        Try
+            Select Case btn.Name
+                Case "B_sparaS1"
+                    ' V_1 must hold an integer, else nothing is sent. 127 is added before the
+                    ' write, so 1 goes out as 128 and 5 as 132.
+                    knx.write(mcS.A_1.Text, CInt(mcS.V_1.Text) + 127, False)
+                Case "B_sparaS2"
+                    knx.write(mcS.A_2.Text, CInt(mcS.V_2.Text) + 127, False)
+                Case "B_sparaS3"
+                    knx.write(mcS.A_3.Text, CInt(mcS.V_3.Text) + 127, False)
+            End Select
+        Catch ex As Exception
+        End Try
 
         btn.Image = My.Resources.Knapp80_over
     End Sub
@@ -368,8 +372,12 @@ Public Class MiniController
     ''' </summary>
     Private Sub B13Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles B_1.Click, B_2.Click, B_3.Click
         Dim btn As Label = CType(eventSender, Label)
-        ' The configured scene number goes out one lower, so a setting of 1 is written as 0.
-        knx.write(bAdress(getBNr(btn.Name)), CInt(sValue(getBNr(btn.Name) - 1)) - 1, False)
+        ' The configured scene number goes out one lower, so a setting of 1 is written as 0. A
+        ' number that is not an integer sends nothing.
+        Try
+            knx.write(bAdress(getBNr(btn.Name)), CInt(sValue(getBNr(btn.Name) - 1)) - 1, False)
+        Catch ex As Exception
+        End Try
         btn.Image = My.Resources.Knapp80_over
     End Sub
 

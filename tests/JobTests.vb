@@ -69,6 +69,15 @@ Public Class JobTests
         Return Nothing
     End Function
 
+    ''' <summary>Lets the window handle the bus's telegrams until done is true, for at most 10 s.</summary>
+    Private Shared Sub WaitFor(ByVal done As Func(Of Boolean))
+        Dim until As Date = Now.AddSeconds(10)
+        While Not done() AndAlso Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        End While
+    End Sub
+
     Private Shared Sub AssertShows(ByVal expected As Image, ByVal c As Object)
         Assert.Equal(CType(expected, Bitmap).GetPixel(1, 1), CType(c.Image, Bitmap).GetPixel(1, 1))
     End Sub
@@ -109,6 +118,11 @@ Public Class JobTests
         Dim f = Start("15/7/10=8600|15/7/11=0C31|15/7/4=00|15/7/5=01|15/7/6=00")
         Assert.Equal("-5,1 " & ChrW(176) & "C", f.T_temp.Text)
 
+        ' A telegram shows at once, with no message box in its way.
+        File.WriteAllText("KNX_bus.txt", File.ReadAllText("KNX_bus.txt").Replace("15/7/10=8600", "15/7/10=0C33"))
+        WaitFor(Function() f.T_temp.Text.StartsWith("21"))
+        Assert.Equal("21,5 " & ChrW(176) & "C", f.T_temp.Text)
+
         Raise(f.B_setting, "OnClick")
         Dim s = CType(Member(f, "mcS"), Global.MiniController.MCSetting)
         s.A_temp.Text = "15/7/11"
@@ -118,11 +132,15 @@ Public Class JobTests
 
     <Fact>
     Public Sub SceneWritesItsNumberLessOne()
-        Settings.SceneNo = "1;5;3"
+        Settings.SceneNo = "1;5;"
         Dim f = Start()
         Raise(f.B_2, "OnClick")
         Assert.Equal("04", Bus("15/7/2"))
         AssertShows(Global.MiniController.My.Resources.Knapp80_over, f.B_2)
+
+        ' An empty scene number sends nothing.
+        Raise(f.B_3, "OnClick")
+        Assert.Null(Bus("15/7/3"))
     End Sub
 
     <Fact>
@@ -148,11 +166,7 @@ Public Class JobTests
         Dim f = Start()
         File.WriteAllText("KNX_bus.txt", File.ReadAllText("KNX_bus.txt").Replace("15/7/5=01", "15/7/5=00"))
         Dim off As Color = CType(Global.MiniController.My.Resources.KnappOff_std, Bitmap).GetPixel(1, 1)
-        Dim until As Date = Now.AddSeconds(10)
-        While CType(f.B_5.Image, Bitmap).GetPixel(1, 1) <> off AndAlso Now < until
-            Application.DoEvents()
-            Threading.Thread.Sleep(50)
-        End While
+        WaitFor(Function() CType(f.B_5.Image, Bitmap).GetPixel(1, 1) = off)
         AssertShows(Global.MiniController.My.Resources.KnappOff_std, f.B_5)
         Raise(f.B_5, "OnClick")
         Assert.Equal("01", Bus("15/7/5"))
@@ -248,6 +262,10 @@ Public Class JobTests
         s.V_1.Text = "5"
         Raise(s.B_sparaS1, "OnClick")
         Assert.Equal("84", Bus(s.A_1.Text))
+
+        s.V_2.Text = ""
+        Raise(s.B_sparaS2, "OnClick")
+        Assert.Null(Bus(s.A_2.Text))
     End Sub
 
     <Fact>
@@ -291,5 +309,10 @@ Public Class JobTests
         Global.MiniController.Lang_Support.PopulateCombo(box, "")
         Assert.Equal(New Object() {"swe", "eng", "deu"}, box.Items.Cast(Of Object)().ToArray())
         Assert.Equal("swe", box.SelectedItem)
+
+        ' A name of another length than three is selected too.
+        Settings.Lang = "en"
+        Global.MiniController.Lang_Support.PopulateCombo(box, "")
+        Assert.Equal("en", box.SelectedItem)
     End Sub
 End Class
