@@ -104,7 +104,7 @@ Public Class MCSetting
     Private Sub B_sparaClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles B_spara.Click
         Dim L1 As Label = eventSender
         L1.Image = My.Resources.Knapp80_over
-        My.Settings.Lang = C_lang.SelectedItem
+        My.Settings.Lang = C_lang.Text
         My.Settings.Titel = N_titel.Text
         ' A Boolean joined to a string becomes "True" or "False", which is the exact text the
         ' loader compares against.

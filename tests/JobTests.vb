@@ -231,7 +231,12 @@ Public Class JobTests
         s.N_1.Text = "Dinner"
         s.C_6.Checked = False
         s.V_2.Text = "7"
+        ' Under Mono, Up and Enter (a key press in the box's inner text box) leave the language box
+        ' showing "swe" with no item selected.
+        Raise(s.C_lang, "OnKeyDown", New KeyEventArgs(Keys.Up))
+        Raise(Member(s.C_lang, "textbox_ctrl"), "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
         Raise(s.B_spara, "OnClick")
+        Assert.Equal("swe", Settings.Lang)
         Assert.Equal("True;15/7/1;Dinner", Settings.B1)
         Assert.Equal("False;15/7/6;Outlet 3", Settings.B6)
         Assert.Equal("1;7;3", Settings.SceneNo)
