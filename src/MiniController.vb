@@ -50,8 +50,9 @@ Public Class MiniController
 
         Try
             ' A missing or unreadable Bakgrund.jpg in the working directory is ignored, and the
-            ' image set in the designer stays.
-            Bakgrund.Image = Image.FromFile(IO.Path.Combine(Environment.CurrentDirectory, "Bakgrund.jpg"))
+            ' image set in the designer stays. The PictureBox gets a 32-bit copy: Mono's libgdiplus
+            ' paints no 24-bit image (a JPEG) at least as large as the box.
+            Bakgrund.Image = New Bitmap(Image.FromFile(IO.Path.Combine(Environment.CurrentDirectory, "Bakgrund.jpg")))
         Catch ex As Exception
         End Try
 
